@@ -54,4 +54,95 @@ Public Class CalculatorTests
         Assert.Equal("=", Find("btnEquals").Text)
     End Sub
 
+    <Fact>
+    Public Sub DigitsAppendToDisplay()
+        Press("btnnum1", "btnnum2", "btnnum3", "btnnum4", "btnnum5", "btnnum6", "btnnum7", "btnnum8", "btnnum9", "btnnum0")
+        Assert.Equal("1234567890", Display)
+    End Sub
+
+    <Fact>
+    Public Sub TwoNumberOperations()
+        Assert.Equal("9", Calculate("7", "btnAdd", "2"))
+        Assert.Equal("5", Calculate("7", "btnSub", "2"))
+        Assert.Equal("14", Calculate("7", "btnMulti", "2"))
+        Assert.Equal("3.5", Calculate("7", "btnDiv", "2"))
+        Assert.Equal("49", Calculate("7", "btnXPower", "2"))
+    End Sub
+
+    <Fact>
+    Public Sub OneNumberOperations()
+        Assert.Equal("81", Calculate("9", "btnPower2", ""))
+        Assert.Equal("3", Calculate("9", "btnRoot", ""))
+        Assert.Equal("0.5", Calculate("50", "btnPercent", ""))
+    End Sub
+
+    <Fact>
+    Public Sub EqualsAgainRepeatsWithShownResult()
+        Assert.Equal("5", Calculate("2", "btnAdd", "3"))
+        Press("btnEquals")
+        Assert.Equal("7", Display)
+    End Sub
+
+    <Fact>
+    Public Sub ClearEmptiesDisplay()
+        Display = "123"
+        Press("btnClear")
+        Assert.Equal("", Display)
+    End Sub
+
+    <Fact>
+    Public Sub Memory()
+        Display = "5"
+        Press("Button6")
+        Assert.Equal("", Display)
+        Assert.Equal("M", Find("btnM").Text)
+        Press("Button5")
+        Assert.Equal("5", Display)
+        Display = "3"
+        Press("Button7", "Button5")
+        Assert.Equal("8", Display)
+        Press("Button4", "Button5")
+        Assert.Equal("0", Display)
+        Assert.Equal("", Find("btnM").Text)
+    End Sub
+
+    <Fact>
+    Public Sub FileExitClosesMainWindow()
+        main.Menu.MenuItems(0).MenuItems(0).PerformClick()
+        Assert.False(main.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub HelpMenuOpensHelpAndInfo()
+        main.Menu.MenuItems(1).MenuItems(0).PerformClick()
+        main.Menu.MenuItems(1).MenuItems(3).PerformClick()
+        Dim help = Application.OpenForms.OfType(Of Calculator.frmCHelp)().Single()
+        Dim info = Application.OpenForms.OfType(Of Calculator.frmInfo)().Single()
+        Assert.Equal("Calculator Help", help.Text)
+        Assert.Contains("MS stores", help.Controls(0).Text)
+        Assert.StartsWith("Calculator 1.0.0.0", info.Controls(0).Text)
+    End Sub
+
+    <Fact>
+    Public Sub OperandsAreRoundedToWholeNumbers()
+        Assert.Equal("6", Calculate("2.5", "btnAdd", "3.5"))
+    End Sub
+
+    <Fact>
+    Public Sub EmptyDisplayReadsAsZero()
+        Assert.Equal("5", Calculate("", "btnAdd", "5"))
+    End Sub
+
+    <Fact>
+    Public Sub EqualsWithoutOperatorLeavesDisplay()
+        Display = "42"
+        Press("btnEquals")
+        Assert.Equal("42", Display)
+    End Sub
+
+    <Fact>
+    Public Sub ZeroDivisorShowsInfinity()
+        Assert.Equal("Infinity", Calculate("5", "btnDiv", "0"))
+    End Sub
+
 End Class
