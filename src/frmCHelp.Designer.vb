@@ -20,7 +20,6 @@ Partial Class frmCHelp
         Me.txtHelp.Text = "0 to 9 add their digit to the display. The display can also be typed into." & vbCrLf & vbCrLf & _
             "+ - x / and x^ (power): enter a number, press the key, enter a second number, then press =." & vbCrLf & vbCrLf & _
             "x² squares, v takes the square root and % divides by 100: enter a number, press the key, then press =." & vbCrLf & vbCrLf & _
-            "The number in the display is rounded to a whole number when an operation key or = takes it." & vbCrLf & vbCrLf & _
             "= again repeats the last operation, with the first number and the shown result." & vbCrLf & vbCrLf & _
             "C clears the display." & vbCrLf & vbCrLf & _
             "MS stores the display in the memory and clears the display; M shows while a value is stored. " & _

@@ -16,10 +16,9 @@ Partial Public Class frmMain
     ''' </summary>
     Dim dblM As Double = "0"
     ''' <summary>
-    ''' oper1 and oper2 are Integer, so each Val result is rounded on assignment: "2.5" becomes 2
-    ''' and "3.5" becomes 4. A value outside the Integer range throws OverflowException.
+    ''' oper1 and oper2 are Double, so each Val result keeps its fraction: "2.5" stays 2.5.
     ''' </summary>
-    Dim oper1, oper2 As Integer, oper3 As String
+    Dim oper1, oper2 As Double, oper3 As String
 
     Private Sub btnnum1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnnum1.Click
         txtans.Text = txtans.Text & Val(1)
@@ -47,7 +46,7 @@ Partial Public Class frmMain
             txtans.Text = oper1 + oper2
         ElseIf oper3 = "÷" Then
             oper2 = Val(txtans.Text)
-            ' Integer / Integer gives a Double, so 7 / 2 shows 3.5. A zero divisor gives Infinity
+            ' 7 / 2 shows 3.5. A zero divisor gives Infinity
             ' or NaN rather than an exception.
             txtans.Text = oper1 / oper2
         ElseIf oper3 = "x" Then

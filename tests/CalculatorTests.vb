@@ -67,6 +67,7 @@ Public Class CalculatorTests
         Assert.Equal("14", Calculate("7", "btnMulti", "2"))
         Assert.Equal("3.5", Calculate("7", "btnDiv", "2"))
         Assert.Equal("49", Calculate("7", "btnXPower", "2"))
+        Assert.Equal("2500000000", Calculate("50000", "btnMulti", "50000"))
     End Sub
 
     <Fact>
@@ -124,8 +125,9 @@ Public Class CalculatorTests
     End Sub
 
     <Fact>
-    Public Sub OperandsAreRoundedToWholeNumbers()
-        Assert.Equal("6", Calculate("2.5", "btnAdd", "3.5"))
+    Public Sub FractionalResultStaysAnOperand()
+        Assert.Equal("3.5", Calculate("7", "btnDiv", "2"))
+        Assert.Equal("7", Calculate(Display, "btnMulti", "2"))
     End Sub
 
     <Fact>
