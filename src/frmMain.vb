@@ -184,8 +184,7 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
-        ' CDbl throws on empty or non-numeric text, while Val elsewhere treats it as 0.
-        dblM = CDbl(txtans.Text)
+        dblM = Val(txtans.Text)
         btnM.Text = "M"
         txtans.Clear()
 

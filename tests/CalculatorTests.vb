@@ -105,6 +105,9 @@ Public Class CalculatorTests
         Press("Button4", "Button5")
         Assert.Equal("0", Display)
         Assert.Equal("", Find("btnM").Text)
+        Display = ""
+        Press("Button6", "Button5")
+        Assert.Equal("0", Display)
     End Sub
 
     <Fact>
