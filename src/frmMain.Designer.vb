@@ -51,10 +51,10 @@ Partial Class frmMain
     Friend WithEvents Button2 As System.Windows.Forms.Button
     Friend WithEvents Panel4 As System.Windows.Forms.Panel
     Friend WithEvents btnM As System.Windows.Forms.Button
-    Friend WithEvents Button4 As System.Windows.Forms.Button
-    Friend WithEvents Button5 As System.Windows.Forms.Button
-    Friend WithEvents Button6 As System.Windows.Forms.Button
-    Friend WithEvents Button7 As System.Windows.Forms.Button
+    Friend WithEvents btnMC As System.Windows.Forms.Button
+    Friend WithEvents btnMR As System.Windows.Forms.Button
+    Friend WithEvents btnMS As System.Windows.Forms.Button
+    Friend WithEvents btnMPlus As System.Windows.Forms.Button
     Friend WithEvents txtans As System.Windows.Forms.TextBox
     Friend WithEvents btnPercent As System.Windows.Forms.Button
     <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
@@ -95,10 +95,10 @@ Partial Class frmMain
         Me.mnuIInfo = New System.Windows.Forms.MenuItem
         Me.Panel4 = New System.Windows.Forms.Panel
         Me.btnM = New System.Windows.Forms.Button
-        Me.Button4 = New System.Windows.Forms.Button
-        Me.Button5 = New System.Windows.Forms.Button
-        Me.Button6 = New System.Windows.Forms.Button
-        Me.Button7 = New System.Windows.Forms.Button
+        Me.btnMC = New System.Windows.Forms.Button
+        Me.btnMR = New System.Windows.Forms.Button
+        Me.btnMS = New System.Windows.Forms.Button
+        Me.btnMPlus = New System.Windows.Forms.Button
         Me.txtans = New System.Windows.Forms.TextBox
         Me.Panel1.SuspendLayout()
         Me.Panel2.SuspendLayout()
@@ -393,10 +393,10 @@ Partial Class frmMain
         'Panel4
         '
         Me.Panel4.Controls.Add(Me.btnM)
-        Me.Panel4.Controls.Add(Me.Button4)
-        Me.Panel4.Controls.Add(Me.Button5)
-        Me.Panel4.Controls.Add(Me.Button6)
-        Me.Panel4.Controls.Add(Me.Button7)
+        Me.Panel4.Controls.Add(Me.btnMC)
+        Me.Panel4.Controls.Add(Me.btnMR)
+        Me.Panel4.Controls.Add(Me.btnMS)
+        Me.Panel4.Controls.Add(Me.btnMPlus)
         Me.Panel4.Location = New System.Drawing.Point(12, 4)
         Me.Panel4.Name = "Panel4"
         Me.Panel4.Size = New System.Drawing.Size(38, 182)
@@ -412,41 +412,41 @@ Partial Class frmMain
         Me.btnM.Size = New System.Drawing.Size(32, 23)
         Me.btnM.TabIndex = 23
         '
-        'Button4
+        'btnMC
         '
-        Me.Button4.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button4.Location = New System.Drawing.Point(3, 54)
-        Me.Button4.Name = "Button4"
-        Me.Button4.Size = New System.Drawing.Size(32, 23)
-        Me.Button4.TabIndex = 10
-        Me.Button4.Text = "MC"
+        Me.btnMC.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnMC.Location = New System.Drawing.Point(3, 54)
+        Me.btnMC.Name = "btnMC"
+        Me.btnMC.Size = New System.Drawing.Size(32, 23)
+        Me.btnMC.TabIndex = 10
+        Me.btnMC.Text = "MC"
         '
-        'Button5
+        'btnMR
         '
-        Me.Button5.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button5.Location = New System.Drawing.Point(3, 86)
-        Me.Button5.Name = "Button5"
-        Me.Button5.Size = New System.Drawing.Size(32, 23)
-        Me.Button5.TabIndex = 11
-        Me.Button5.Text = "MR"
+        Me.btnMR.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnMR.Location = New System.Drawing.Point(3, 86)
+        Me.btnMR.Name = "btnMR"
+        Me.btnMR.Size = New System.Drawing.Size(32, 23)
+        Me.btnMR.TabIndex = 11
+        Me.btnMR.Text = "MR"
         '
-        'Button6
+        'btnMS
         '
-        Me.Button6.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button6.Location = New System.Drawing.Point(3, 118)
-        Me.Button6.Name = "Button6"
-        Me.Button6.Size = New System.Drawing.Size(32, 23)
-        Me.Button6.TabIndex = 12
-        Me.Button6.Text = "MS"
+        Me.btnMS.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnMS.Location = New System.Drawing.Point(3, 118)
+        Me.btnMS.Name = "btnMS"
+        Me.btnMS.Size = New System.Drawing.Size(32, 23)
+        Me.btnMS.TabIndex = 12
+        Me.btnMS.Text = "MS"
         '
-        'Button7
+        'btnMPlus
         '
-        Me.Button7.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button7.Location = New System.Drawing.Point(3, 150)
-        Me.Button7.Name = "Button7"
-        Me.Button7.Size = New System.Drawing.Size(32, 23)
-        Me.Button7.TabIndex = 13
-        Me.Button7.Text = "M+"
+        Me.btnMPlus.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnMPlus.Location = New System.Drawing.Point(3, 150)
+        Me.btnMPlus.Name = "btnMPlus"
+        Me.btnMPlus.Size = New System.Drawing.Size(32, 23)
+        Me.btnMPlus.TabIndex = 13
+        Me.btnMPlus.Text = "M+"
         '
         'txtans
         '

@@ -94,19 +94,19 @@ Public Class CalculatorTests
     <Fact>
     Public Sub Memory()
         Display = "5"
-        Press("Button6")
+        Press("btnMS")
         Assert.Equal("", Display)
         Assert.Equal("M", Find("btnM").Text)
-        Press("Button5")
+        Press("btnMR")
         Assert.Equal("5", Display)
         Display = "3"
-        Press("Button7", "Button5")
+        Press("btnMPlus", "btnMR")
         Assert.Equal("8", Display)
-        Press("Button4", "Button5")
+        Press("btnMC", "btnMR")
         Assert.Equal("0", Display)
         Assert.Equal("", Find("btnM").Text)
         Display = ""
-        Press("Button6", "Button5")
+        Press("btnMS", "btnMR")
         Assert.Equal("0", Display)
     End Sub
 
