@@ -21,11 +21,11 @@ Partial Public Class frmMain
     Dim oper1, oper2 As Double, oper3 As String
 
     Private Sub btnnum1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnnum1.Click
-        txtans.Text = txtans.Text & Val(1)
+        txtans.Text = txtans.Text & "1"
     End Sub
 
     Private Sub btnnum2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnnum2.Click
-        txtans.Text = txtans.Text & Val(2)
+        txtans.Text = txtans.Text & "2"
     End Sub
 
     Private Sub btnadd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
@@ -71,27 +71,27 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub Btnnum3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnnum3.Click
-        txtans.Text = txtans.Text & Val(3)
+        txtans.Text = txtans.Text & "3"
     End Sub
 
     Private Sub Btnnum4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnnum4.Click
-        txtans.Text = txtans.Text & Val(4)
+        txtans.Text = txtans.Text & "4"
     End Sub
 
     Private Sub Btnnum5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnnum5.Click
-        txtans.Text = txtans.Text & Val(5)
+        txtans.Text = txtans.Text & "5"
     End Sub
 
     Private Sub Btnnum6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnnum6.Click
-        txtans.Text = txtans.Text & Val(6)
+        txtans.Text = txtans.Text & "6"
     End Sub
 
     Private Sub Btnnum7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnnum7.Click
-        txtans.Text = txtans.Text & Val(7)
+        txtans.Text = txtans.Text & "7"
     End Sub
 
     Private Sub Btnnum8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnnum8.Click
-        txtans.Text = txtans.Text & Val(8)
+        txtans.Text = txtans.Text & "8"
     End Sub
 
     Private Sub Btnclear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClear.Click
@@ -107,11 +107,11 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub Btnnum0_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnnum0.Click
-        txtans.Text = txtans.Text & Val(0)
+        txtans.Text = txtans.Text & "0"
     End Sub
 
     Private Sub Btnnum9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnnum9.Click
-        txtans.Text = txtans.Text & Val(9)
+        txtans.Text = txtans.Text & "9"
     End Sub
 
     Private Sub btnmulti_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMulti.Click
