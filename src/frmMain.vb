@@ -11,10 +11,10 @@ Partial Public Class frmMain
     End Sub
 
     ''' <summary>
-    ''' The string is converted to the Double 0. This holds the memory value, and btnM shows "M"
+    ''' This holds the memory value, and btnM shows "M"
     ''' while one is stored.
     ''' </summary>
-    Dim dblM As Double = "0"
+    Dim dblM As Double = 0
     ''' <summary>
     ''' oper1 and oper2 are Double, so each Val result keeps its fraction: "2.5" stays 2.5.
     ''' </summary>
@@ -173,12 +173,12 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub btnMC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMC.Click
-        dblM = "0"
+        dblM = 0
         btnM.Text = ""
     End Sub
 
     Private Sub btnMR_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMR.Click
-        txtans.Text = CType(dblM, String)
+        txtans.Text = dblM
 
 
     End Sub
